@@ -1,0 +1,795 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class structureData
+    Inherits Global.System.Data.DataSet
+    
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class vURADataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnCOES As Global.System.Data.DataColumn
+        
+        Private columnLIESML As Global.System.Data.DataColumn
+        
+        Private columnLIDAGN As Global.System.Data.DataColumn
+        
+        Private columnLIDAGP As Global.System.Data.DataColumn
+        
+        Private columnCOESAD As Global.System.Data.DataColumn
+        
+        Private columnLIESML_AD As Global.System.Data.DataColumn
+        
+        Private columnCOESAF As Global.System.Data.DataColumn
+        
+        Private columnLIESML_AF As Global.System.Data.DataColumn
+        
+        Private columnCTCOES As Global.System.Data.DataColumn
+        
+        Private columnCOESNH As Global.System.Data.DataColumn
+        
+        Private columnCOESNF As Global.System.Data.DataColumn
+        
+        Private columnLICOAD As Global.System.Data.DataColumn
+        
+        Private columnLIVOIE As Global.System.Data.DataColumn
+        
+        Private columnLILIEU As Global.System.Data.DataColumn
+        
+        Private columnLICOMM As Global.System.Data.DataColumn
+        
+        Private columnCOEST1 As Global.System.Data.DataColumn
+        
+        Private columnCOESTL As Global.System.Data.DataColumn
+        
+        Private columnLIESMC As Global.System.Data.DataColumn
+        
+        Private columnHEOEE1 As Global.System.Data.DataColumn
+        
+        Private columnHEOEE2 As Global.System.Data.DataColumn
+        
+        Private columnHEOEE3 As Global.System.Data.DataColumn
+        
+        Private columnHEOEE4 As Global.System.Data.DataColumn
+        
+        Private columnHEOEJ1 As Global.System.Data.DataColumn
+        
+        Private columnHEOEJ2 As Global.System.Data.DataColumn
+        
+        Private columnHEOEJ3 As Global.System.Data.DataColumn
+        
+        Private columnHEOEJ4 As Global.System.Data.DataColumn
+        
+        Private columnHEOEL1 As Global.System.Data.DataColumn
+        
+        Private columnHEOEL2 As Global.System.Data.DataColumn
+        
+        Private columnHEOEL3 As Global.System.Data.DataColumn
+        
+        Private columnHEOEM1 As Global.System.Data.DataColumn
+        
+        Private columnHEOEL4 As Global.System.Data.DataColumn
+        
+        Private columnHEOEM2 As Global.System.Data.DataColumn
+        
+        Private columnHEOEM3 As Global.System.Data.DataColumn
+        
+        Private columnHEOEM4 As Global.System.Data.DataColumn
+        
+        Private columnHEOEV1 As Global.System.Data.DataColumn
+        
+        Private columnHEOEV2 As Global.System.Data.DataColumn
+        
+        Private columnHEOEV3 As Global.System.Data.DataColumn
+        
+        Private columnHEOEV4 As Global.System.Data.DataColumn
+        
+        Private columnHEOES1 As Global.System.Data.DataColumn
+        
+        Private columnHEOES2 As Global.System.Data.DataColumn
+        
+        Private columnHEOES3 As Global.System.Data.DataColumn
+        
+        Private columnHEOES4 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            ' BeginInit and EndInit bracket InitClass, so the table treats the column setup as one
+            ' initialization.
+            MyBase.New
+            Me.TableName = "vURA"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            ' Copies only table-level settings from another table, not its columns or rows.
+            ' table.DataSet is read without a check, so a table that is not in any data set raises
+            ' a NullReferenceException here.
+            MyBase.New
+            Me.TableName = table.TableName
+            ' Each of these settings is copied only when it differs from the owning data set.
+            ' Settings equal to the data set's are left unset, and this table then takes them from
+            ' whichever data set it joins.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their names, through ToString, not by object reference.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            ' Prefix and MinimumCapacity are always copied.
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            ' InitVars has to run after MyBase.New, because the base constructor is what rebuilds
+            ' the columns from info.
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property COESColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOES
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIESMLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIESML
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIDAGNColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIDAGN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIDAGPColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIDAGP
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property COESADColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOESAD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIESML_ADColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIESML_AD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property COESAFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOESAF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIESML_AFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIESML_AF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CTCOESColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCTCOES
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property COESNHColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOESNH
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property COESNFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOESNF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LICOADColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLICOAD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIVOIEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIVOIE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LILIEUColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLILIEU
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LICOMMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLICOMM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property COEST1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOEST1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property COESTLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOESTL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIESMCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIESMC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEE1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEE1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEE2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEE2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEE3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEE3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEE4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEE4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEJ1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEJ1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEJ2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEJ2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEJ3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEJ3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEJ4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEJ4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEL1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEL1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEL2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEL2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEL3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEL3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEM1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEM1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEL4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEL4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEM2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEM2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEM3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEM3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEM4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEM4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEV1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEV1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEV2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEV2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEV3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEV3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOEV4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOEV4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOES1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOES1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOES2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOES2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOES3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOES3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEOES4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEOES4
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Browsable(false) keeps this out of designer property grids. The value equals Rows.Count,
+        ''' so rows in the Deleted state that have not been accepted are still counted.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As vURARow
+            Get
+                ' An index outside the Rows collection throws. The cast assumes that every row in
+                ' the table is a vURARow.
+                Return CType(Me.Rows(index),vURARow)
+            End Get
+        End Property
+        
+        Public Event vURARowChanging As vURARowChangeEventHandler
+        
+        Public Event vURARowChanged As vURARowChangeEventHandler
+        
+        Public Event vURARowDeleting As vURARowChangeEventHandler
+        
+        Public Event vURARowDeleted As vURARowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddvURARow(ByVal row As vURARow)
+            ' Rows.Add throws if the row already belongs to this table or to another table.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddvURARow( _
+                    ByVal COES As String,  _
+                    ByVal LIESML As String,  _
+                    ByVal LIDAGN As String,  _
+                    ByVal LIDAGP As String,  _
+                    ByVal COESAD As String,  _
+                    ByVal LIESML_AD As String,  _
+                    ByVal COESAF As String,  _
+                    ByVal LIESML_AF As String,  _
+                    ByVal CTCOES As String,  _
+                    ByVal COESNH As Single,  _
+                    ByVal COESNF As Single,  _
+                    ByVal LICOAD As String,  _
+                    ByVal LIVOIE As String,  _
+                    ByVal LILIEU As String,  _
+                    ByVal LICOMM As String,  _
+                    ByVal COEST1 As String,  _
+                    ByVal COESTL As String,  _
+                    ByVal LIESMC As String,  _
+                    ByVal HEOEE1 As String,  _
+                    ByVal HEOEE2 As String,  _
+                    ByVal HEOEE3 As String,  _
+                    ByVal HEOEE4 As String,  _
+                    ByVal HEOEJ1 As String,  _
+                    ByVal HEOEJ2 As String,  _
+                    ByVal HEOEJ3 As String,  _
+                    ByVal HEOEJ4 As String,  _
+                    ByVal HEOEL1 As String,  _
+                    ByVal HEOEL2 As String,  _
+                    ByVal HEOEL3 As String,  _
+                    ByVal HEOEM1 As String,  _
+                    ByVal HEOEL4 As String,  _
+                    ByVal HEOEM2 As String,  _
+                    ByVal HEOEM3 As String,  _
+                    ByVal HEOEM4 As String,  _
+                    ByVal HEOEV1 As String,  _
+                    ByVal HEOEV2 As String,  _
+                    ByVal HEOEV3 As String,  _
+                    ByVal HEOEV4 As String,  _
+                    ByVal HEOES1 As String,  _
+                    ByVal HEOES2 As String,  _
+                    ByVal HEOES3 As String,  _
+                    ByVal HEOES4 As String) As vURARow
+            Dim rowvURARow As vURARow = CType(Me.NewRow,vURARow)
+            ' ItemArray assigns values by position, so this array must list them in the table's
+            ' column order. HEOEM1 sits between HEOEL3 and HEOEL4 here, the same as in the field
+            ' list and the parameter list. COESNH and COESNF are the only Single values; all the
+            ' others are strings.
+            Dim columnValuesArray() As Object = New Object() {COES, LIESML, LIDAGN, LIDAGP, COESAD, LIESML_AD, COESAF, LIESML_AF, CTCOES, COESNH, COESNF, LICOAD, LIVOIE, LILIEU, LICOMM, COEST1, COESTL, LIESMC, HEOEE1, HEOEE2, HEOEE3, HEOEE4, HEOEJ1, HEOEJ2, HEOEJ3, HEOEJ4, HEOEL1, HEOEL2, HEOEL3, HEOEM1, HEOEL4, HEOEM2, HEOEM3, HEOEM4, HEOEV1, HEOEV2, HEOEV3, HEOEV4, HEOES1, HEOES2, HEOES3, HEOES4}
+            ' ItemArray is set while the row is still detached, so Rows.Add inserts it with every
+            ' value already in place.
+            rowvURARow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowvURARow)
+            Return rowvURARow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            ' Yields untyped DataRow items, and callers cast each one to vURARow.
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' MyBase.Clone gets the copy from CreateInstance and then copies the schema into it.
+            ' InitVars runs on the copy only after its columns exist.
+            Dim cln As vURADataTable = CType(MyBase.Clone,vURADataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' The base Clone and Copy call this to get an instance of the typed class. Without it,
+            ' the CType in Clone would fail.
+            Return New vURADataTable()
+        End Function
+        
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class vEMPLOYESDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            ' Columns are added in this order, which fixes their ordinals and the positions
+            ' ItemArray uses. All of them are String element columns that allow DBNull and have no
+            ' default value.
+            Me.columnCOTIC = New Global.System.Data.DataColumn("COTIC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOTIC)
+            Me.columnLIEMNO = New Global.System.Data.DataColumn("LIEMNO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIEMNO)
+            Me.columnLIEMPR = New Global.System.Data.DataColumn("LIEMPR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIEMPR)
+            Me.columnCOBACE = New Global.System.Data.DataColumn("COBACE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOBACE)
+            Me.columnCOEMCL = New Global.System.Data.DataColumn("COEMCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOEMCL)
+            Me.columnCOEM = New Global.System.Data.DataColumn("COEM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOEM)
+            Me.columnCOEMMA = New Global.System.Data.DataColumn("COEMMA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOEMMA)
+            Me.columnCOPO = New Global.System.Data.DataColumn("COPO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOPO)
+            Me.columnLIPOLG = New Global.System.Data.DataColumn("LIPOLG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIPOLG)
+            Me.columnCTCOPO = New Global.System.Data.DataColumn("CTCOPO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCTCOPO)
+            Me.columnLIPOTY = New Global.System.Data.DataColumn("LIPOTY", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIPOTY)
+            Me.columnLIADEM = New Global.System.Data.DataColumn("LIADEM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIADEM)
+            Me.columnCOES = New Global.System.Data.DataColumn("COES", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOES)
+            Me.columnLIESML = New Global.System.Data.DataColumn("LIESML", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIESML)
+            Me.columnLIESMC = New Global.System.Data.DataColumn("LIESMC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIESMC)
+            Me.columnCOACPO = New Global.System.Data.DataColumn("COACPO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOACPO)
+            Me.columnCOES_AFFECT = New Global.System.Data.DataColumn("COES_AFFECT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOES_AFFECT)
+            Me.columnLIESML_AFFECT = New Global.System.Data.DataColumn("LIESML_AFFECT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIESML_AFFECT)
+            Me.columnLIESMC_AFFECT = New Global.System.Data.DataColumn("LIESMC_AFFECT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIESMC_AFFECT)
+            Me.columnCOESAF = New Global.System.Data.DataColumn("COESAF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOESAF)
+            Me.columnLIDECO = New Global.System.Data.DataColumn("LIDECO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLIDECO)
+            Me.columnCOESTL = New Global.System.Data.DataColumn("COESTL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOESTL)
+            ' MaxLength is checked on assignment. For example, a five-character value in COTIC,
+            ' whose limit is 4, raises an ArgumentException.
+            Me.columnCOTIC.MaxLength = 4
+            Me.columnLIEMNO.MaxLength = 15
+            Me.columnLIEMPR.MaxLength = 15
+            Me.columnCOBACE.MaxLength = 5
+            Me.columnCOEMCL.MaxLength = 25
+            Me.columnCOEM.MaxLength = 7
+            Me.columnCOEMMA.MaxLength = 7
+            Me.columnCOPO.MaxLength = 5
+            Me.columnLIPOLG.MaxLength = 64
+            Me.columnCTCOPO.MaxLength = 3
+            Me.columnLIPOTY.MaxLength = 32
+            Me.columnLIADEM.MaxLength = 100
+            Me.columnCOES.MaxLength = 5
+            Me.columnLIESML.MaxLength = 64
+            Me.columnLIESMC.MaxLength = 32
+            Me.columnCOACPO.MaxLength = 10
+            Me.columnCOES_AFFECT.MaxLength = 5
+            Me.columnLIESML_AFFECT.MaxLength = 64
+            Me.columnLIESMC_AFFECT.MaxLength = 32
+            Me.columnCOESAF.MaxLength = 5
+            ' A ReadOnly column can still be given a value on a new row before that row is added.
+            ' Once the row is in the table, setting LIDECO raises a ReadOnlyException. Its values
+            ' are also limited to 31 characters.
+            Me.columnLIDECO.ReadOnly = true
+            Me.columnLIDECO.MaxLength = 31
+            Me.columnCOESTL.MaxLength = 17
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewvEMPLOYESRow() As vEMPLOYESRow
+            ' The new row is detached. It has the table's columns but is not in Rows until it is
+            ' added.
+            Dim rowvEMPLOYESRow As vEMPLOYESRow = CType(Me.NewRow,vEMPLOYESRow)
+            Return rowvEMPLOYESRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' This makes NewRow return vEMPLOYESRow instances, and the casts in this class rely on
+            ' that.
+            Return New vEMPLOYESRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            ' Tells the base table which row type to use when it builds typed row arrays.
+            Return GetType(vEMPLOYESRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base handler runs first. The typed event is raised only when
+            ' vEMPLOYESRowChangedEvent, the event's backing delegate, has handlers, so no event
+            ' object is built when nobody listens. The other three overrides below follow the same
+            ' pattern.
+            MyBase.OnRowChanged(e)
+            If (Not (Me.vEMPLOYESRowChangedEvent) Is Nothing) Then
+                RaiseEvent vEMPLOYESRowChanged(Me, New vEMPLOYESRowChangeEvent(CType(e.Row,vEMPLOYESRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.vEMPLOYESRowChangingEvent) Is Nothing) Then
+                RaiseEvent vEMPLOYESRowChanging(Me, New vEMPLOYESRowChangeEvent(CType(e.Row,vEMPLOYESRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.vEMPLOYESRowDeletedEvent) Is Nothing) Then
+                RaiseEvent vEMPLOYESRowDeleted(Me, New vEMPLOYESRowChangeEvent(CType(e.Row,vEMPLOYESRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.vEMPLOYESRowDeletingEvent) Is Nothing) Then
+                RaiseEvent vEMPLOYESRowDeleting(Me, New vEMPLOYESRowChangeEvent(CType(e.Row,vEMPLOYESRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovevEMPLOYESRow(ByVal row As vEMPLOYESRow)
+            ' Rows.Remove drops the row immediately and leaves no Deleted row behind for change
+            ' tracking. It throws if the row is not in this table.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        ''' <summary>
+        ''' Builds the XML schema type used when this table is serialized, and adds the whole data
+        ''' set schema to xs unless an equal schema is already in it.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            ' A fresh data set is built only to read its Namespace and its schema; no rows are
+            ' involved.
+            Dim ds As structureData = New structureData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            ' Allows any number of elements from the XML Schema namespace, including none, ahead
+            ' of the diffgram element.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            ' Decimal.MaxValue is how XmlSchemaAny expresses an unbounded maximum.
+            any1.MaxOccurs = Decimal.MaxValue
+            ' Lax means validators check these elements only where they know a matching schema.
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            ' MinOccurs 1 with the default MaxOccurs of 1 requires exactly one diffgram element
+            ' after the schema elements.
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' FixedValue pins each attribute, so the XML must carry exactly this namespace and
+            ' this table type name.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "vEMPLOYESDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' The set may already hold schemas for this target namespace. Each one is compared
+            ' byte for byte with dsSchema so the same schema is not added twice.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    ' dsSchema is written once, outside the loop. Each candidate is written into
+                    ' s2, which SetLength(0) empties first so bytes from an earlier, longer
+                    ' candidate do not remain.
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Schemas of different byte lengths cannot be equal, so the byte walk is
+                        ' skipped for them.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' The Position test comes first, so ReadByte is not called once s1 is
+                            ' exhausted.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Reaching the end of s1 ends the search and returns without adding
+                            ' dsSchema to xs.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' The streams are closed on every path, including the early Return inside the
+                    ' loop.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' Reached when no candidate ended the search, or when xs held nothing for this
+            ' namespace.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+End Class

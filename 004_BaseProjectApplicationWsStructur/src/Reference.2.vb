@@ -54,14 +54,6 @@ Public Class ListeDesEmployesPourUnMetierCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesEmployesPourUnMetierCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesPourUnMetierCompletedEventArgs)
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesEmployesPourUneUraCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesPourUneUraCompletedEventArgs)
-
-'''<remarks/>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
@@ -89,10 +81,6 @@ Public Class ListeDesEmployesPourUneUraCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesEmployesPourUneUraSansDoublonCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesPourUneUraSansDoublonCompletedEventArgs)
 
 '''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -124,10 +112,6 @@ Public Class ListeDesEmployesPourUneUraSansDoublonCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesEmployesCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesCompletedEventArgs)
-
-'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -153,10 +137,6 @@ Public Class ListeDesEmployesCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesResponsablesAgenceCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesResponsablesAgenceCompletedEventArgs)
 
 '''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -188,10 +168,6 @@ Public Class ListeDesResponsablesAgenceCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesDirecteursDeSecteurCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesDirecteursDeSecteurCompletedEventArgs)
-
-'''<remarks/>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
@@ -217,10 +193,6 @@ Public Class ListeDesDirecteursDeSecteurCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesAgencesCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesAgencesCompletedEventArgs)
 
 '''<remarks/>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -251,10 +223,6 @@ Public Class ListeDesAgencesCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesStructuresSiegesCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesStructuresSiegesCompletedEventArgs)
-
-'''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
@@ -279,10 +247,6 @@ Public Class ListeDesStructuresSiegesCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesSecteursCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesSecteursCompletedEventArgs)
 
 '''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -310,10 +274,6 @@ Public Class ListeDesSecteursCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesSecteursPourUneDirectionCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesSecteursPourUneDirectionCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
@@ -344,10 +304,6 @@ Public Class ListeDesSecteursPourUneDirectionCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesDirectionsCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesDirectionsCompletedEventArgs)
-
-'''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
  System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -372,10 +328,6 @@ Public Class ListeDesDirectionsCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesAgencesPourUnSecteurCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesAgencesPourUnSecteurCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
@@ -404,10 +356,6 @@ Public Class ListeDesAgencesPourUnSecteurCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeDesAgencesPourUneDirectionCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesAgencesPourUneDirectionCompletedEventArgs)
-
-'''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
@@ -432,10 +380,6 @@ Public Class ListeDesAgencesPourUneDirectionCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub UraDataCompletedEventHandler(ByVal sender As Object, ByVal e As UraDataCompletedEventArgs)
 
 '''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -465,10 +409,6 @@ Public Class UraDataCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub UraAgenceCompletCompletedEventHandler(ByVal sender As Object, ByVal e As UraAgenceCompletCompletedEventArgs)
-
-'''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
@@ -495,10 +435,6 @@ Public Class UraAgenceCompletCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub UraSiegeCompletCompletedEventHandler(ByVal sender As Object, ByVal e As UraSiegeCompletCompletedEventArgs)
-
-'''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
  System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -523,10 +459,6 @@ Public Class UraSiegeCompletCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub EstResponsableCompletedEventHandler(ByVal sender As Object, ByVal e As EstResponsableCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
@@ -559,10 +491,6 @@ Public Class EstResponsableCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub UnResponsableSiegeCompletedEventHandler(ByVal sender As Object, ByVal e As UnResponsableSiegeCompletedEventArgs)
-
-'''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
@@ -592,10 +520,6 @@ Public Class UnResponsableSiegeCompletedEventArgs
 End Class
 
 '''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub ListeCTCOPO_CCDADSCompletedEventHandler(ByVal sender As Object, ByVal e As ListeCTCOPO_CCDADSCompletedEventArgs)
-
-'''<remarks/>
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
@@ -623,10 +547,6 @@ Public Class ListeCTCOPO_CCDADSCompletedEventArgs
         End Get
     End Property
 End Class
-
-'''<remarks/>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
-Public Delegate Sub UnResponsableAgenceCompletedEventHandler(ByVal sender As Object, ByVal e As UnResponsableAgenceCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _

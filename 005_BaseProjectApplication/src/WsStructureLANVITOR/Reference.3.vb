@@ -392,4 +392,84 @@ Namespace WsStructureLANVITOR
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesEmployesPourUnMetierCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesPourUnMetierCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesEmployesPourUneUraCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesPourUneUraCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesEmployesPourUneUraSansDoublonCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesPourUneUraSansDoublonCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesEmployesCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesEmployesCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesResponsablesAgenceCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesResponsablesAgenceCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesDirecteursDeSecteurCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesDirecteursDeSecteurCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesAgencesCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesAgencesCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesStructuresSiegesCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesStructuresSiegesCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesSecteursCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesSecteursCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesSecteursPourUneDirectionCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesSecteursPourUneDirectionCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesDirectionsCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesDirectionsCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesAgencesPourUnSecteurCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesAgencesPourUnSecteurCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeDesAgencesPourUneDirectionCompletedEventHandler(ByVal sender As Object, ByVal e As ListeDesAgencesPourUneDirectionCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UraDataCompletedEventHandler(ByVal sender As Object, ByVal e As UraDataCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UraAgenceCompletCompletedEventHandler(ByVal sender As Object, ByVal e As UraAgenceCompletCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UraSiegeCompletCompletedEventHandler(ByVal sender As Object, ByVal e As UraSiegeCompletCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub EstResponsableCompletedEventHandler(ByVal sender As Object, ByVal e As EstResponsableCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UnResponsableSiegeCompletedEventHandler(ByVal sender As Object, ByVal e As UnResponsableSiegeCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub ListeCTCOPO_CCDADSCompletedEventHandler(ByVal sender As Object, ByVal e As ListeCTCOPO_CCDADSCompletedEventArgs)
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub UnResponsableAgenceCompletedEventHandler(ByVal sender As Object, ByVal e As UnResponsableAgenceCompletedEventArgs)
 End Namespace

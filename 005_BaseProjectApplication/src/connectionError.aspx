@@ -3,6 +3,7 @@
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">
     <title></title>
+    <meta charset="utf-8" />
 </head>
 <body>
     <form id="frm_MAIN" runat="server">

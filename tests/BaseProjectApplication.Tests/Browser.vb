@@ -4,15 +4,22 @@ Imports System.Text
 
 ''' <summary>
 ''' One user's browser against the application that host/test.sh starts at http://127.0.0.1:8080/:
-''' it keeps the session cookie and does not follow redirects.
+''' it signs in as logon "DOMAIN\MNEMO" (stubs/users.htpasswd), keeps the session cookie and does not
+''' follow redirects.
 ''' </summary>
 Public Class Browser
     Private ReadOnly cookies As New CookieContainer()
+    Private ReadOnly logon As String
+
+    Public Sub New(logon As String)
+        Me.logon = logon
+    End Sub
 
     Public Function Send(path As String, Optional form As String = Nothing) As (Status As HttpStatusCode, Location As String, Body As String)
         Dim request = CType(WebRequest.Create("http://127.0.0.1:8080/" & path), HttpWebRequest)
         request.CookieContainer = cookies
         request.AllowAutoRedirect = False
+        request.Headers("Authorization") = "Basic " & Convert.ToBase64String(Encoding.ASCII.GetBytes(logon & ":password"))
         If form IsNot Nothing Then
             request.Method = "POST"
             request.ContentType = "application/x-www-form-urlencoded"

@@ -5,7 +5,7 @@ Public Class ConnectionErrorTests
 
     <Fact>
     Public Sub ConnectionErrorShowsTheApplicationNamesAndItsButtonOpensTheHomePage()
-        Dim browser As New Browser()
+        Dim browser As New Browser("LANVITOR\LNV001")
         Dim page = browser.Send("connectionError.aspx")
         Assert.Equal(HttpStatusCode.OK, page.Status)
         Assert.Matches("<title>\s*Erreur de connexion - LANVITOR\s*</title>", page.Body)

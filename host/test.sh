@@ -5,7 +5,7 @@ cd "$(dirname "$0")/.."
 host/start.sh > host/start.log 2>&1 &
 trap 'kill $! 2>/dev/null; wait' EXIT
 for i in $(seq 120); do
-    curl -s -o /dev/null http://127.0.0.1:8080/ && break
+    curl -sf -o /dev/null http://127.0.0.1:8080/stubs/wsstructure.asmx && break
     sleep 1
 done
 dotnet test BaseProjectApplication.sln

@@ -13,9 +13,6 @@ End Module
 <XmlType([Namespace]:=Ns)>
 Public Class Collaborateur
     Public pErreur As String
-    Public pCivilite As String
-    Public pNom As String
-    Public pPrenom As String
     Public pMnemo As String
     Public pUra As String
     Public pNbAffectations As String
@@ -25,7 +22,6 @@ End Class
 Public Class Ura
     Public pErreur As String
     Public pUra As String
-    Public pLibelleLongUra As String
 End Class
 
 ''' <summary>A bank's data file: its collaborators and its units.</summary>

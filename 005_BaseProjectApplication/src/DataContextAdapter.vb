@@ -3,8 +3,8 @@ Imports System.Web
 Public Class DataContextAdapter
 
     ''' <summary>
-    ''' The session holds a single context; asking for another bank reuses it and only repoints its
-    ''' connection.
+    ''' The session holds a single context; asking for another bank replaces it with a new context
+    ''' for that bank.
     ''' </summary>
     Public Shared Function GetInstance(Optional banque As String = "LANVITOR") As DataContext
         If SessionAdapter.GetDataContext() Is Nothing Then
@@ -12,10 +12,11 @@ Public Class DataContextAdapter
         End If
         Dim poDataCtx As DataContext
         poDataCtx = SessionAdapter.GetDataContext()
-        ' Assigning banque swaps the connection string, so the context follows the last bank
-        ' requested.
+        ' Another bank gets a new context, so no entity tracked for the previous bank is returned.
         If banque <> poDataCtx.banque Then
+            poDataCtx = New DataContext()
             poDataCtx.banque = banque
+            SessionAdapter.SetDataContext(poDataCtx)
         End If
         Return poDataCtx
     End Function

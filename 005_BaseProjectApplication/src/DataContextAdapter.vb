@@ -3,7 +3,7 @@ Imports System.Web
 Public Class DataContextAdapter
 
     ''' <summary>
-    ''' The session holds a single context; asking for another bank replaces it with a new context
+    ''' Each request holds a single context; asking for another bank replaces it with a new context
     ''' for that bank.
     ''' </summary>
     Public Shared Function GetInstance(Optional banque As String = "LANVITOR") As DataContext

@@ -15,8 +15,8 @@ Public Class SessionAdapter
     Private Const UserName As String = "USER"
 
     ''' <summary>
-    ''' A session counts as timed out whenever the mnemonic is missing, even if bank, user or
-    ''' context are still stored.
+    ''' A session counts as timed out whenever the mnemonic is missing, even if bank or user are
+    ''' still stored.
     ''' </summary>
     Public Shared ReadOnly Property TimedOut() As Boolean
         Get
@@ -44,13 +44,14 @@ Public Class SessionAdapter
     End Sub
 
     Public Shared Function GetDataContext() As DataContext
-        ' Returns Nothing when nothing is stored; a value of another type under this key throws
-        ' InvalidCastException.
-        Return DirectCast(Current.Session(DataContextName), DataContext)
+        ' The context is kept for the current request only, so no later request reads entities
+        ' it tracked. Returns Nothing when nothing is stored; a value of another type under this
+        ' key throws InvalidCastException.
+        Return DirectCast(Current.Items(DataContextName), DataContext)
     End Function
 
     Public Shared Sub SetDataContext(ByVal dataCtx As DataContext)
-        Current.Session.Item(DataContextName) = dataCtx
+        Current.Items(DataContextName) = dataCtx
     End Sub
 
     'Dictionary des wsStrcture
